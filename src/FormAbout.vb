@@ -9,7 +9,7 @@ Public Class FormAbout
 
         ' The link's own text is opened as the address, so editing the label changes where it
         ' goes.
-        System.Diagnostics.Process.Start(LinkZalnenexHome.Text)
+        OpenAddress(LinkZalnenexHome.Text)
 
     End Sub
 
@@ -30,31 +30,31 @@ Public Class FormAbout
     Private Sub LinkUpdateCheck_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkUpdateCheck.LinkClicked
 
         'Check the server for any updates.
-        System.Diagnostics.Process.Start(LinkZalnenexHome.Text & "software.php?mode=update&app=" & My.Application.Info.AssemblyName & "&ver=" & LabelVersion2.Text)
+        OpenAddress(LinkZalnenexHome.Text & "software.php?mode=update&app=" & My.Application.Info.AssemblyName & "&ver=" & LabelVersion2.Text)
 
     End Sub
 
     Private Sub LinkBrinolorProfile_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkBrinolorProfile.LinkClicked
 
-        System.Diagnostics.Process.Start("http://forum.example/member.php?u=1000")
+        OpenAddress("http://forum.example/member.php?u=1000")
 
     End Sub
 
     Private Sub LinkBrinolorThread_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkBrinolorThread.LinkClicked
 
-        System.Diagnostics.Process.Start("http://forums.steampowered.com/forums/showthread.php?t=98416")
+        OpenAddress("http://forums.steampowered.com/forums/showthread.php?t=98416")
 
     End Sub
 
     Private Sub LinkBraleniaHomepage_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkBraleniaHomepage.LinkClicked
 
-        System.Diagnostics.Process.Start("http://iconartist.example")
+        OpenAddress("http://iconartist.example")
 
     End Sub
 
     Private Sub LinkBraleniaEmail_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkBraleniaEmail.LinkClicked
 
-        System.Diagnostics.Process.Start("mailto:iconartist@mail.example")
+        OpenAddress("mailto:iconartist@mail.example")
 
     End Sub
 

@@ -85,7 +85,6 @@ Partial Class FormMain
     Me.ToolTipBalloon.AutoPopDelay = 5000
     Me.ToolTipBalloon.InitialDelay = 500
     Me.ToolTipBalloon.IsBalloon = True
-    Me.ToolTipBalloon.OwnerDraw = True
     Me.ToolTipBalloon.ReshowDelay = 0
     Me.ToolTipBalloon.ShowAlways = True
     Me.ToolTipBalloon.ToolTipIcon = System.Windows.Forms.ToolTipIcon.Info

@@ -45,11 +45,11 @@ Public Class FormMain
 
     Private Sub LinkLabelDreksGuidelines_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelDreksGuidelines.LinkClicked
         ' Open the server guidelines thread in the user's default web browser.
-        System.Diagnostics.Process.Start("http://forums.steampowered.com/forums/showthread.php?t=98416")
+        OpenAddress("http://forums.steampowered.com/forums/showthread.php?t=98416")
     End Sub
 
     Private Sub LinkBandwidth_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkBandwidth.LinkClicked
-        System.Diagnostics.Process.Start("http://www.speedtest.net/")
+        OpenAddress("http://www.speedtest.net/")
     End Sub
 
     ' Recommended slots
