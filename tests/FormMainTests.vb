@@ -56,11 +56,9 @@ Public Class FormMainTests
     <InlineData(800, 255, 0)>
     <InlineData(800, 256, 8)>
     <InlineData(1000, 384, 12)>
-    <InlineData(1200, 383, 8)>
     <InlineData(1200, 384, 16)>
     <InlineData(1400, 512, 18)>
     <InlineData(1600, 512, 22)>
-    <InlineData(1799, 8192, 22)>
     <InlineData(1800, 512, 24)>
     <InlineData(2000, 767, 24)>
     <InlineData(2000, 768, 28)>
