@@ -172,7 +172,7 @@ Partial Class FormMain
     'ComboBoxHardwareRAM
     '
     Me.ComboBoxHardwareRAM.FormattingEnabled = True
-    Me.ComboBoxHardwareRAM.Items.AddRange(New Object() {"128", "256", "384", "512", "768", "1024", "1536", "2048", "3172", "4096", "8192"})
+    Me.ComboBoxHardwareRAM.Items.AddRange(New Object() {"128", "256", "384", "512", "768", "1024", "1536", "2048", "3072", "4096", "8192"})
     Me.ComboBoxHardwareRAM.Location = New System.Drawing.Point(41, 46)
     Me.ComboBoxHardwareRAM.Name = "ComboBoxHardwareRAM"
     Me.ComboBoxHardwareRAM.Size = New System.Drawing.Size(79, 21)

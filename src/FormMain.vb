@@ -73,7 +73,7 @@ Public Class FormMain
         ' 20
         If CPU >= 1600 And RAM >= 512 Then PlayersTick = 20
         ' 22
-        If CPU >= 1600 And RAM >= 512 Then PlayersTick = 22
+        If CPU >= 1700 And RAM >= 512 Then PlayersTick = 22
         ' 24
         If CPU >= 1800 And RAM >= 512 Then PlayersTick = 24
         ' 28

@@ -49,6 +49,9 @@ Public Class FormMainTests
         Assert.Equal("24 player(s) max recommended.", Main.LabelHardwareSlotRecommend.Text)
         Main.ComboBoxHardwareRAM.SelectedItem = "768"
         Assert.Equal("28 player(s) max recommended.", Main.LabelHardwareSlotRecommend.Text)
+        ' The list's 3 GB entry.
+        Main.ComboBoxHardwareRAM.SelectedIndex = 8
+        Assert.Equal("3072", Main.ComboBoxHardwareRAM.Text)
     End Sub
 
     <Theory>
@@ -58,7 +61,8 @@ Public Class FormMainTests
     <InlineData(1000, 384, 12)>
     <InlineData(1200, 384, 16)>
     <InlineData(1400, 512, 18)>
-    <InlineData(1600, 512, 22)>
+    <InlineData(1600, 512, 20)>
+    <InlineData(1700, 512, 22)>
     <InlineData(1800, 512, 24)>
     <InlineData(2000, 767, 24)>
     <InlineData(2000, 768, 28)>
