@@ -89,7 +89,7 @@ Public Class FormMain
     ''' Both handlers read both combos, so a change to either updates the label. Text that does not
     ''' parse counts as 0, which gives 0 players.
     ''' </summary>
-    Private Sub ComboBoxHardwareCPU_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxHardwareCPU.SelectedValueChanged
+    Private Sub ComboBoxHardwareCPU_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxHardwareCPU.SelectedValueChanged
         ' Get values for Hardware CPU and RAM from their respective textboxes.
         Dim HardwareCPU As Integer : Int32.TryParse(ComboBoxHardwareCPU.Text, HardwareCPU)
         Dim HardwareRAM As Integer : Int32.TryParse(ComboBoxHardwareRAM.Text, HardwareRAM)
@@ -99,7 +99,7 @@ Public Class FormMain
         LabelHardwareSlotRecommend.Text = RecommendedCount & " player(s) max recommended."
     End Sub
 
-    Private Sub ComboBoxHardwareRAM_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxHardwareRAM.SelectedValueChanged
+    Private Sub ComboBoxHardwareRAM_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxHardwareRAM.SelectedValueChanged
         ' Get values for Hardware CPU and RAM from their respective textboxes.
         Dim HardwareCPU As Integer : Int32.TryParse(ComboBoxHardwareCPU.Text, HardwareCPU)
         Dim HardwareRAM As Integer : Int32.TryParse(ComboBoxHardwareRAM.Text, HardwareRAM)
