@@ -60,29 +60,29 @@ Public Class FormMain
         ' highest tier that both CPU and RAM meet wins. Keep new tiers in ascending order. Below
         ' 800 MHz or 256 MB the result stays 0. Example: 2000 MHz with 512 MB gives 24, because
         ' the 28 tier needs 768 MB.
-        Dim PlayersTick As Integer = 0
+        Dim RecommendedPlayers As Integer = 0
 
         ' 8
-        If CPU >= 800 And RAM >= 256 Then PlayersTick = 8
+        If CPU >= 800 And RAM >= 256 Then RecommendedPlayers = 8
         ' 12
-        If CPU >= 1000 And RAM >= 384 Then PlayersTick = 12
+        If CPU >= 1000 And RAM >= 384 Then RecommendedPlayers = 12
         ' 16
-        If CPU >= 1200 And RAM >= 384 Then PlayersTick = 16
+        If CPU >= 1200 And RAM >= 384 Then RecommendedPlayers = 16
         ' 18
-        If CPU >= 1400 And RAM >= 512 Then PlayersTick = 18
+        If CPU >= 1400 And RAM >= 512 Then RecommendedPlayers = 18
         ' 20
-        If CPU >= 1600 And RAM >= 512 Then PlayersTick = 20
+        If CPU >= 1600 And RAM >= 512 Then RecommendedPlayers = 20
         ' 22
-        If CPU >= 1700 And RAM >= 512 Then PlayersTick = 22
+        If CPU >= 1700 And RAM >= 512 Then RecommendedPlayers = 22
         ' 24
-        If CPU >= 1800 And RAM >= 512 Then PlayersTick = 24
+        If CPU >= 1800 And RAM >= 512 Then RecommendedPlayers = 24
         ' 28
-        If CPU >= 2000 And RAM >= 768 Then PlayersTick = 28
+        If CPU >= 2000 And RAM >= 768 Then RecommendedPlayers = 28
         ' 32
-        If CPU >= 2200 And RAM >= 768 Then PlayersTick = 32
+        If CPU >= 2200 And RAM >= 768 Then RecommendedPlayers = 32
 
         ' Return recommended players
-        Return PlayersTick
+        Return RecommendedPlayers
     End Function
 
     ''' <summary>
